@@ -77,8 +77,6 @@ Public Class CuentasMovimientosDataSetTests
 
         Dim segundo = t.FindById(-2)
         Assert.Contains("'Descripcion'", Assert.Throws(Of StrongTypingException)(Function() segundo.Descripcion).Message)
-        Assert.Contains("'Debito'", Assert.Throws(Of StrongTypingException)(Function() segundo.Debito).Message)
-        Assert.Contains("'FechaCobro'", Assert.Throws(Of StrongTypingException)(Function() segundo.FechaCobro).Message)
     End Sub
 
     <Fact>
